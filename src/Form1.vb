@@ -194,6 +194,12 @@ Public Class Form1
         ' selection would load the whole file into the RichTextBox.
         Dim chk_state As Boolean = CheckBox1.CheckState
         CheckBox1.Checked = False
+        ' Convert, Delete Item and both Clear Lists are off until the loop ends, because DoEvents
+        ' below would run them while a worker is busy and the loop still reads lst.
+        Button2.Enabled = False
+        Button3.Enabled = False
+        Button5.Enabled = False
+        ClearListToolStripMenuItem.Enabled = False
         Me.Update()
 
         For i As Integer = 0 To lst.Count - 1
@@ -282,6 +288,10 @@ Public Class Form1
 
             End If
         Next
+        Button2.Enabled = True
+        Button3.Enabled = True
+        Button5.Enabled = True
+        ClearListToolStripMenuItem.Enabled = True
 
         ' Restoring the checkbox raises CheckedChanged, which reselects the current item. If the
         ' preview was on, the last file in the list loads again.

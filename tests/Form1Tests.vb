@@ -134,9 +134,27 @@ Public Class Form1Tests
                        IO.File.WriteAllText(longer & ".csv", String.Concat(Enumerable.Repeat("old" & vbLf, 100)))
                        Dim form = Opened()
                        Queue(form, longer, shorter)
+                       ' While the first file converts, the user presses Convert, Delete Item and both Clear Lists.
+                       Dim pressed As Boolean = False
+                       Dim failure As Exception = Nothing
+                       AddHandler form.BackgroundWorker1.ProgressChanged, Sub()
+                                                                              If pressed Then Return
+                                                                              pressed = True
+                                                                              Try
+                                                                                  form.Button2.PerformClick()
+                                                                                  form.Button5.PerformClick()
+                                                                                  form.Button3.PerformClick()
+                                                                                  form.ClearListToolStripMenuItem.PerformClick()
+                                                                              Catch ex As Exception
+                                                                                  failure = ex
+                                                                              End Try
+                                                                          End Sub
 
                        Dim shown = Answering(Sub() form.Button2.PerformClick(), Press("OK"))
                        Assert.Equal("All files converted and exported to source locations.", shown.Single())
+                       Assert.Null(failure)
+                       Assert.Equal(2, form.ListBox1.Items.Count)
+                       Assert.True(form.Button2.Enabled AndAlso form.Button3.Enabled AndAlso form.Button5.Enabled AndAlso form.ClearListToolStripMenuItem.Enabled)
                        Assert.Equal(String.Join(vbLf, lines.Take(25)) & vbLf, IO.File.ReadAllText(longer & ".csv"))
                        Assert.Equal("x1" & vbLf & "x2" & vbLf & "x3" & vbLf, IO.File.ReadAllText(shorter & ".csv"))
                        Assert.Equal("100% Total Complete", form.Label5.Text)
