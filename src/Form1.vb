@@ -383,15 +383,17 @@ Public Class Form1
 
     ''' <summary>
     ''' Runs on a pool thread and handles trial mode. It copies the source line by line into memory
-    ''' and writes the result in one go at the end. Every exception is swallowed, so
-    ''' RunWorkerCompleted still fires and the batch moves on to the next file.
+    ''' and writes the result in one go at the end. An exception closes both files and goes on to
+    ''' RunWorkerCompleted, which reports it, and the batch moves on to the next file.
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        Dim objReader As StreamReader = Nothing
+        Dim export_file As StreamWriter = Nothing
 
         Try
             ' File.OpenRead shares the file for reading, so File.ReadAllLines can open it again on
             ' the next line. The file is read twice: once to count lines and once to copy them.
-            Dim objReader As New StreamReader(File.OpenRead(sor))
+            objReader = New StreamReader(File.OpenRead(sor))
 
             ' mx is 0 for an empty file. The loop body then never runs, so the percentage never
             ' divides by zero.
@@ -408,7 +410,6 @@ Public Class Form1
             If File.Exists(exp.ToString) Then
                 File.Delete(exp)
             End If
-            Dim export_file As StreamWriter
             ' The output is created before reading starts. If an exception occurs before the Write
             ' below, the file exists but holds no text. The StreamWriter writes UTF-8 whatever the
             ' source encoding was.
@@ -455,7 +456,9 @@ Public Class Form1
             export_file.Write(write_cont)
             export_file.Close()
 
-        Catch ex As Exception
+        Finally
+            If objReader IsNot Nothing Then objReader.Close()
+            If export_file IsNot Nothing Then export_file.Close()
         End Try
 
     End Sub
@@ -483,12 +486,13 @@ Public Class Form1
 
 
     ''' <summary>
-    ''' This is what ends Button2's wait loop. Because DoWork swallows its errors, this handler runs
-    ''' for every file.
+    ''' This is what ends Button2's wait loop. It runs for every file, and names the file when
+    ''' DoWork failed.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 
         bgw_complete = True
+        If e.Error IsNot Nothing Then MsgBox("Could not convert '" & Path.GetFileName(sor) & "': " & e.Error.Message)
 
     End Sub
 
@@ -3202,7 +3206,7 @@ Public Class Form1
     ''' <summary>
     ''' Handles licensed mode. It copies the source unchanged under the new name, and overwrite is
     ''' True, so an existing output is replaced. Nothing catches errors here: an exception goes to
-    ''' RunWorkerCompleted, which still sets bgw_complete, so the batch carries on.
+    ''' RunWorkerCompleted, which still sets bgw_complete and reports it, so the batch carries on.
     ''' </summary>
     Private Sub BackgroundWorker2_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
 
@@ -3230,10 +3234,12 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This sets the flag that Button2's wait loop checks. It is raised even when DoWork threw.
+    ''' This sets the flag that Button2's wait loop checks. It is raised even when DoWork threw, and
+    ''' then names the file.
     ''' </summary>
     Private Sub BackgroundWorker2_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
         bgw_complete = True
+        If e.Error IsNot Nothing Then MsgBox("Could not convert '" & Path.GetFileName(sor) & "': " & e.Error.Message)
 
         ProgressBar1.Update()
 

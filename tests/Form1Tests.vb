@@ -201,7 +201,7 @@ Public Class Form1Tests
                        Assert.Equal("", form.RichTextBox1.Text)
                        Assert.Equal("Document Preview:", form.Label3.Text)
 
-                       Answering(Sub() form.Button2.PerformClick(), Press("OK"))
+                       Answering(Sub() form.Button2.PerformClick(), Press("OK"), Press("OK"))
                        Assert.False(IO.File.Exists(gone & ".csv"))
                        Assert.Equal("kept" & vbLf, IO.File.ReadAllText(kept & ".csv"))
                        form.Close()
