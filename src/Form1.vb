@@ -17,11 +17,12 @@ Public Class Form1
     ''' Source path of the file being processed. The UI thread sets it before starting a worker, and
     ''' the worker reads it.
     ''' </summary>
-    Dim sor As String
+    Dim source_path As String
     ''' <summary>
-    ''' Destination path for the file being processed. It follows the same hand-off rule as sor.
+    ''' Destination path for the file being processed. It follows the same hand-off rule as
+    ''' source_path.
     ''' </summary>
-    Dim exp As String
+    Dim export_path As String
 
     ''' <summary>
     ''' Full source paths in the same order as the ListBox1 items. Every add or remove must touch
@@ -31,7 +32,7 @@ Public Class Form1
     ''' <summary>
     ''' 1-based number of the file being converted, used only in the status text.
     ''' </summary>
-    Dim cc As Integer = 0
+    Dim file_number As Integer = 0
     ''' <summary>
     ''' Set by either worker's RunWorkerCompleted handler and reset before each file. Button2 waits
     ''' on it.
@@ -67,11 +68,11 @@ Public Class Form1
     ''' <summary>
     ''' Number of files finished in the current batch.
     ''' </summary>
-    Dim lb6 As Integer = 0
+    Dim files_done As Integer = 0
     ''' <summary>
     ''' Overall batch percentage, 0 to 100, shown on Label5 and ProgressBar1.
     ''' </summary>
-    Dim lb6p As Integer = 0
+    Dim total_percent As Integer = 0
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         LoadDocuments()
@@ -152,11 +153,11 @@ Public Class Form1
     ''' </summary>
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         'Start Converting
-        cc = 0
+        file_number = 0
         cr = 0
         pr = 0
-        lb6 = 0
-        lb6p = 0
+        files_done = 0
+        total_percent = 0
         Dim export_location As String = ""
 
 
@@ -203,7 +204,7 @@ Public Class Form1
         Me.Update()
 
         For i As Integer = 0 To lst.Count - 1
-            cc = cc + 1
+            file_number = file_number + 1
 
             ' Selecting each item shows progress in the list. With the preview switched off, this
             ' only changes Label3.
@@ -211,34 +212,34 @@ Public Class Form1
 
             bgw_complete = False
 
-            ' lb6 counts the files already finished, so the first file shows 0%. Assigning the
-            ' Double to an Integer rounds to the nearest even value. Example: 1 of 3 done gives
+            ' files_done counts the files already finished, so the first file shows 0%. Assigning
+            ' the Double to an Integer rounds to the nearest even value. Example: 1 of 3 done gives
             ' 33.33, shown as 33; 2 of 3 gives 66.67, shown as 67.
-            lb6p = (lb6 / lst.Count) * 100
+            total_percent = (files_done / lst.Count) * 100
 
-            Label5.Text = lb6p & "% Total Complete"
+            Label5.Text = total_percent & "% Total Complete"
             Label5.Update()
-            ProgressBar1.Value = lb6p
+            ProgressBar1.Value = total_percent
             ProgressBar1.Update()
 
-            ' The workers read sor and exp from their own thread. Both fields must be set before
-            ' RunWorkerAsync is called and left alone until bgw_complete is True.
-            sor = lst(i)
+            ' The workers read source_path and export_path from their own thread. Both fields must be
+            ' set before RunWorkerAsync is called and left alone until bgw_complete is True.
+            source_path = lst(i)
 
             If RadioButton1.Checked = True Then
                 ' The original extension is kept and the chosen one is appended. Example:
                 ' "scan.csv" with "txt" selected becomes "scan.csv.txt", written to the chosen
                 ' folder.
-                exp = export_location & "\" & Path.GetFileName(lst(i)) & "." & ComboBox1.Text
+                export_path = export_location & "\" & Path.GetFileName(lst(i)) & "." & ComboBox1.Text
             Else
                 ' Without a custom folder, the output goes next to the source. Example:
                 ' "C:\data\scan.csv" becomes "C:\data\scan.csv.txt".
-                exp = lst(i) & "." & ComboBox1.Text
+                export_path = lst(i) & "." & ComboBox1.Text
             End If
 
             ' With a license, BackgroundWorker2 copies the file byte for byte with no line limit.
             ' In trial mode, BackgroundWorker1 copies it line by line and stops at lim lines. Both
-            ' write to the same exp path.
+            ' write to the same export_path.
             If BobMarlies = False Then
                 ' RunWorkerAsync throws InvalidOperationException if the worker is still busy. The
                 ' wait loop below makes sure one file finishes before the next call.
@@ -263,8 +264,9 @@ Public Class Form1
                     j = j + 1
                 Loop Until j > 6 / 2
 
-                ' Counted after the wait, so lb6 includes only files whose worker has completed.
-                lb6 = lb6 + 1
+                ' Counted after the wait, so files_done includes only files whose worker has
+                ' completed.
+                files_done = files_done + 1
 
             Else
 
@@ -284,7 +286,7 @@ Public Class Form1
                     j = j + 1
                 Loop Until j > 6 / 2
 
-                lb6 = lb6 + 1
+                files_done = files_done + 1
 
             End If
         Next
@@ -393,11 +395,11 @@ Public Class Form1
         Try
             ' File.OpenRead shares the file for reading, so File.ReadAllLines can open it again on
             ' the next line. The file is read twice: once to count lines and once to copy them.
-            objReader = New StreamReader(File.OpenRead(sor))
+            objReader = New StreamReader(File.OpenRead(source_path))
 
             ' mx is 0 for an empty file. The loop body then never runs, so the percentage never
             ' divides by zero.
-            mx = File.ReadAllLines(sor.ToString).Length
+            mx = File.ReadAllLines(source_path.ToString).Length
             cr = 0
             pr = 0
 
@@ -407,13 +409,13 @@ Public Class Form1
 
             ' The old output is removed first. If reading fails later, no earlier version of the
             ' output is left.
-            If File.Exists(exp.ToString) Then
-                File.Delete(exp)
+            If File.Exists(export_path.ToString) Then
+                File.Delete(export_path)
             End If
             ' The output is created before reading starts. If an exception occurs before the Write
             ' below, the file exists but holds no text. The StreamWriter writes UTF-8 whatever the
             ' source encoding was.
-            export_file = New StreamWriter(exp.ToString)
+            export_file = New StreamWriter(export_path.ToString)
             Dim write_cont As String = String.Empty
 
             ' Peek returns -1 at the end of the stream. A file that ends without a final newline
@@ -470,14 +472,14 @@ Public Class Form1
     Private Sub BackgroundWorker1_ProgressChanged(sender As System.Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
 
         Try
-            Label2.Text = "Currently converting #" & cc & " - '" & Path.GetFileName(sor) & "'."
+            Label2.Text = "Currently converting #" & file_number & " - '" & Path.GetFileName(source_path) & "'."
         Catch ex As Exception
-            Label2.Text = "Currently converting #" & cc & " - '" & Path.GetFileName(sor) & "'."
+            Label2.Text = "Currently converting #" & file_number & " - '" & Path.GetFileName(source_path) & "'."
         End Try
 
-        Label5.Text = lb6p & "% Total Complete"
+        Label5.Text = total_percent & "% Total Complete"
         Label5.Update()
-        ProgressBar1.Value = lb6p
+        ProgressBar1.Value = total_percent
         ProgressBar1.Update()
 
         Label2.Update()
@@ -492,7 +494,7 @@ Public Class Form1
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 
         bgw_complete = True
-        If e.Error IsNot Nothing Then MsgBox("Could not convert '" & Path.GetFileName(sor) & "': " & e.Error.Message)
+        If e.Error IsNot Nothing Then MsgBox("Could not convert '" & Path.GetFileName(source_path) & "': " & e.Error.Message)
 
     End Sub
 
@@ -3215,7 +3217,7 @@ Public Class Form1
         Dim pr As Integer = 1
         BackgroundWorker2.ReportProgress(pr)
 
-        File.Copy(sor, exp, True)
+        File.Copy(source_path, export_path, True)
 
         BackgroundWorker2.ReportProgress(pr)
     End Sub
@@ -3226,9 +3228,9 @@ Public Class Form1
     ''' </summary>
     Private Sub BackgroundWorker2_ProgressChanged(sender As System.Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker2.ProgressChanged
 
-        Label5.Text = lb6p & "% Total Complete"
+        Label5.Text = total_percent & "% Total Complete"
         Label5.Update()
-        ProgressBar1.Value = lb6p
+        ProgressBar1.Value = total_percent
         ProgressBar1.Update()
 
     End Sub
@@ -3239,7 +3241,7 @@ Public Class Form1
     ''' </summary>
     Private Sub BackgroundWorker2_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
         bgw_complete = True
-        If e.Error IsNot Nothing Then MsgBox("Could not convert '" & Path.GetFileName(sor) & "': " & e.Error.Message)
+        If e.Error IsNot Nothing Then MsgBox("Could not convert '" & Path.GetFileName(source_path) & "': " & e.Error.Message)
 
         ProgressBar1.Update()
 
