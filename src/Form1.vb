@@ -425,10 +425,10 @@ Public Class Form1
 
                 Dim l_add As String = ""
 
-                Dim stg As String = objReader.ReadLine()
+                Dim line_text As String = objReader.ReadLine()
                 ' Split always returns at least one element, so tein(0) exists even for an empty
                 ' line.
-                Dim tein As String() = stg.Split(";"c)
+                Dim tein As String() = line_text.Split(";"c)
 
                 cmmnt = ";"
 
@@ -436,7 +436,7 @@ Public Class Form1
 
                 ' Lines are joined with LF only. CRLF sources come out with LF line ends, and the
                 ' output always ends with an LF.
-                write_cont = write_cont & stg & vbLf
+                write_cont = write_cont & line_text & vbLf
 
                 pr = Math.Round((cr / mx) * 100, 0)
                 BackgroundWorker1.ReportProgress(pr)
@@ -3254,10 +3254,10 @@ Public Class Form1
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
 
-        Dim yui As Integer = ListBox1.SelectedIndex
+        Dim idx As Integer = ListBox1.SelectedIndex
 
         ListBox1.SelectedIndex = -1
-        ListBox1.SelectedIndex = yui
+        ListBox1.SelectedIndex = idx
 
     End Sub
 
