@@ -84,7 +84,6 @@ Public Class Form1
     ''' </summary>
     Private Sub LoadDocuments()
         Dim ofd As New OpenFileDialog()
-        Dim file_loc As String
         Dim file_list As String
 
         ofd.Title = "Open File Dialog"
@@ -122,21 +121,20 @@ Public Class Form1
 
         If ofd.ShowDialog() = DialogResult.OK Then
             For Each file_name As String In ofd.FileNames
-                file_loc = file_name
                 ' TextBox1 ends up holding the last file chosen, which the next open uses as its
                 ' starting folder.
-                TextBox1.Text = file_loc
+                TextBox1.Text = file_name
 
-                lst.Add(file_loc)
+                lst.Add(file_name)
 
                 ' Paths longer than 45 characters are shortened for display to the first 10
                 ' characters, " ... ", and the last 31. Example: a 60-character path shows
                 ' characters 1 to 10 and 30 to 60. Code that needs the real path must read it from
                 ' lst.
-                If (Len(file_loc) > 45) Then
-                    ListBox1.Items.Add(Mid(file_loc, 1, 10) & " ... " & Mid(file_loc, Len(file_loc) - 30, 31))
+                If (Len(file_name) > 45) Then
+                    ListBox1.Items.Add(Mid(file_name, 1, 10) & " ... " & Mid(file_name, Len(file_name) - 30, 31))
                 Else
-                    ListBox1.Items.Add(file_loc)
+                    ListBox1.Items.Add(file_name)
                 End If
             Next
         End If
@@ -399,23 +397,19 @@ Public Class Form1
 
             ' mx is 0 for an empty file. The loop body then never runs, so the percentage never
             ' divides by zero.
-            mx = File.ReadAllLines(source_path.ToString).Length
+            mx = File.ReadAllLines(source_path).Length
             cr = 0
             pr = 0
 
-            Dim l_data As New List(Of String)
-
-            Dim cmmnt As String = ""
-
             ' The old output is removed first. If reading fails later, no earlier version of the
             ' output is left.
-            If File.Exists(export_path.ToString) Then
+            If File.Exists(export_path) Then
                 File.Delete(export_path)
             End If
             ' The output is created before reading starts. If an exception occurs before the Write
             ' below, the file exists but holds no text. The StreamWriter writes UTF-8 whatever the
             ' source encoding was.
-            export_file = New StreamWriter(export_path.ToString)
+            export_file = New StreamWriter(export_path)
             Dim write_cont As String = String.Empty
 
             ' Peek returns -1 at the end of the stream. A file that ends without a final newline
@@ -423,17 +417,7 @@ Public Class Form1
             Do Until objReader.Peek() < 0
                 cr = cr + 1
 
-                Dim l_add As String = ""
-
                 Dim line_text As String = objReader.ReadLine()
-                ' Split always returns at least one element, so tein(0) exists even for an empty
-                ' line.
-                Dim tein As String() = line_text.Split(";"c)
-
-                cmmnt = ";"
-
-                l_data.Add(tein(0))
-
                 ' Lines are joined with LF only. CRLF sources come out with LF line ends, and the
                 ' output always ends with an LF.
                 write_cont = write_cont & line_text & vbLf
